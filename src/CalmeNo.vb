@@ -94,7 +94,7 @@ Public Class CalmeNo
         End Set
     End Property
 
-    Private ErrorCheck As UInt16
+    Private ErrorCheck As String
     Private PrintResult As String = "1"
     Private Con As System.Data.Common.DbConnection
     Private Cmd As System.Data.Common.DbCommand
@@ -221,7 +221,7 @@ Public Class CalmeNo
                     StoreInfoXML = New XmlDocument
                     StoreInfoXML.LoadXml(StoreInfoResult)
                 Else
-                    Throw New ApplicationException(CopyHeader & " - ssp_GetStoreDetails4PrintOut")
+                    Throw New ApplicationException(StoreInfoResult & " - ssp_GetStoreDetails4PrintOut")
                 End If
             End If
             StoreDetails = StoreInfoXML.DocumentElement.SelectSingleNode("//StoreDetails/Store")
@@ -239,7 +239,7 @@ Public Class CalmeNo
                     CustomerInfoXML = New XmlDocument
                     CustomerInfoXML.LoadXml(CustomerInfoResult)
                 Else
-                    Throw New ApplicationException(CopyHeader & " - ssp_GetCustomerDetails4PrintOut")
+                    Throw New ApplicationException(CustomerInfoResult & " - ssp_GetCustomerDetails4PrintOut")
                 End If
                 CustomerInfo = CustomerInfoXML.DocumentElement.SelectSingleNode("//CustomerDetails/Customer")
             End If
@@ -444,15 +444,15 @@ Public Class CalmeNo
             BillReport.DataMember = "Product"
 
 
-            BillReport.cellSNo.DataBindings.Add("Text", Dset, "Products.SNo")
-            BillReport.cellParticulars.DataBindings.Add("Text", Dset, "Products.ProductName")
-            BillReport.cellMFR.DataBindings.Add("Text", Dset, "Products.MfrShortName")
-            BillReport.cellBatch.DataBindings.Add("Text", Dset, "Products.BatchDescription")
-            BillReport.cellExp.DataBindings.Add("Text", Dset, "Products.ExpiryDate")
-            BillReport.cellQty.DataBindings.Add("Text", Dset, "Products.Quantity")
-            BillReport.cellUPrice.DataBindings.Add("Text", Dset, "Products.Price")
-            BillReport.cellDisc.DataBindings.Add("Text", Dset, "Products.PrdLelDict")
-            BillReport.cellValue.DataBindings.Add("Text", Dset, "Products.MRPTotal")
+            BillReport.cellSNo.DataBindings.Add("Text", Dset, "Product.SNo")
+            BillReport.cellParticulars.DataBindings.Add("Text", Dset, "Product.ProductName")
+            BillReport.cellMFR.DataBindings.Add("Text", Dset, "Product.MfrShortName")
+            BillReport.cellBatch.DataBindings.Add("Text", Dset, "Product.BatchDescription")
+            BillReport.cellExp.DataBindings.Add("Text", Dset, "Product.ExpiryDate")
+            BillReport.cellQty.DataBindings.Add("Text", Dset, "Product.Quantity")
+            BillReport.cellUPrice.DataBindings.Add("Text", Dset, "Product.Price")
+            BillReport.cellDisc.DataBindings.Add("Text", Dset, "Product.PrdLelDict")
+            BillReport.cellValue.DataBindings.Add("Text", Dset, "Product.MRPTotal")
 
             ErrorCheck = "13"
             ' The tax procedure takes the same keys as the first lookup. The payment procedure
