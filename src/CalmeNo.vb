@@ -466,14 +466,14 @@ Public Class CalmeNo
             ' variable for the tax query does not change the printed lines.
             Dset = New DataSet
             Helper.GetResult(Con, ParamTable, "ssp_GetTaxDescription", True, Nothing, Dset, Nothing, Nothing)
-            ' Every qualifying row overwrites the previous one, so only the last row with a
-            ' nonzero amount and a description reaches the labels.
+            ' Every qualifying row overwrites the previous one. A later row with a nonzero amount
+            ' and a blank or null description clears the description and keeps the amount.
             For Each lTaxRow As DataRow In Dset.Tables(0).Rows
                 ' DBNull passes the Nothing test but its ToString is empty, so null amounts are
                 ' skipped before the numeric compare.
                 If Not lTaxRow("TaxAmount") Is Nothing AndAlso lTaxRow("TaxAmount").ToString <> "" AndAlso
                    lTaxRow("TaxAmount") <> 0 Then
-                    If Not lTaxRow("TaxDescription") Is Nothing AndAlso lTaxRow("TaxDescription") <> "" Then
+                    If Not lTaxRow("TaxDescription") Is Nothing AndAlso lTaxRow("TaxDescription").ToString <> "" Then
                         taxlen = lTaxRow("LocalSalesTax").ToString
                         taxdesc = lTaxRow("TaxDescription").ToString
                         taxamt = (lTaxRow("TaxAmount").ToString)

@@ -31,6 +31,9 @@ Public Class LinesAndTotalsTest
         Assert.Equal("Cash : 1000.00" & vbCrLf & "Card : 275.80", Report.lblPaymentDetails.Text)
         Assert.Equal("Thank you" & vbCrLf & "Goods once sold will not be taken back" & vbCrLf, Report.lblFooterMessage.Text)
         Assert.Equal("For Green Agro", Report.lblFooter2.Text)
+
+        Dim UnnamedTax = BillPrintRun.Print("INSERT INTO BillTax VALUES (7, '2026-03-04', 'A', 15, NULL, 'LST', 5);")
+        Assert.Equal("", UnnamedTax.lbltaxdec.Text.TrimEnd())
     End Sub
 
 End Class
