@@ -117,7 +117,7 @@ Public Class CalmeNo
     Public Function CreatePrint() As Object Implements IBillPrint.CreatePrint
         Dim BillHeader As XmlNode    ' Define an "xml Node" to manipulate separate nodes inside nodelist
         Dim QueryStr As String
-        Dim CustomCode As String
+        Dim CustomerCode As String
         Dim BillHeaderResult As String
         Dim BillDetailResult As String
         Dim BillXML As XmlDocument
@@ -130,7 +130,7 @@ Public Class CalmeNo
         Dim CustomerInfoXML As XmlDocument
         Dim CustomerInfo As XmlNode
         Dim StoreInfoXML As XmlDocument
-        Dim BillHeaderFooter1 As String
+        Dim FooterMessage As String
         Dim TotalAmount As String
         Dim Precision4Trans As String
         Dim Precision4Report As String
@@ -140,11 +140,11 @@ Public Class CalmeNo
         Dim Value As Decimal
         Dim Tax As Decimal
         Dim Total As Decimal
-        Dim GPL As XmlNodeList
+        Dim ProductNodes As XmlNodeList
 
-        Dim DsetAmount As Double
-        Dim BillParty As Object
-        Dim strmulti2, strbilltitle, strmulti, strmulti1, strmultiattributes As StringBuilder
+        Dim ProductCount As Double
+        Dim ProductNode As Object
+        Dim strmulti2, strbilltitle, strstoredetails, strcustomeraddress, strcustomerattributes As StringBuilder
         Dim i As Integer
         Dim sreader As StringReader
         Dim Lelval As String
@@ -155,10 +155,10 @@ Public Class CalmeNo
         Dim transactiondeb As Double = 0
 
         strmulti2 = Nothing
-        strmulti1 = Nothing
-        strmultiattributes = Nothing
+        strcustomeraddress = Nothing
+        strcustomerattributes = Nothing
         strbilltitle = Nothing
-        strmulti = Nothing
+        strstoredetails = Nothing
 
         Try
             ' Initialize ErrorCheck
@@ -230,11 +230,11 @@ Public Class CalmeNo
             ' Get Customer Code
             BillHeader = BillXML.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
 
-            CustomCode = BillHeader.Attributes("CustomerCode").Value
+            CustomerCode = BillHeader.Attributes("CustomerCode").Value
 
             'Get Customer Info
-            If (CustomCode <> "" AndAlso CustomCode <> 0 AndAlso CustomCode IsNot Nothing) Then
-                CustomerInfoResult = Helper.GetResult4StoredProcedure("ssp_GetCustomerDetails4PrintOut", CustomCode)
+            If (CustomerCode <> "" AndAlso CustomerCode <> 0 AndAlso CustomerCode IsNot Nothing) Then
+                CustomerInfoResult = Helper.GetResult4StoredProcedure("ssp_GetCustomerDetails4PrintOut", CustomerCode)
                 If CustomerInfoResult.Contains("<CustomerDetails>") Then
                     CustomerInfoXML = New XmlDocument
                     CustomerInfoXML.LoadXml(CustomerInfoResult)
@@ -253,15 +253,15 @@ Public Class CalmeNo
             ' "Product" table used as DataMember below.
             Dset.ReadXml(sreader)
 
-            DsetAmount = Dset.Tables(0).Rows.Count
+            ProductCount = Dset.Tables(0).Rows.Count
 
             ErrorCheck = "5"
-            GPL = BillDetailXML.DocumentElement.SelectNodes("//BillInfo/Product")
+            ProductNodes = BillDetailXML.DocumentElement.SelectNodes("//BillInfo/Product")
 
-            For Each BillParty In GPL
-                Tax = Tax + Val(BillParty.Attributes("TaxAmount").value)
-                Total = Total + Val(BillParty.Attributes("GrossAmount").value)
-            Next BillParty
+            For Each ProductNode In ProductNodes
+                Tax = Tax + Val(ProductNode.Attributes("TaxAmount").Value)
+                Total = Total + Val(ProductNode.Attributes("GrossAmount").Value)
+            Next ProductNode
 
             ErrorCheck = "6"
             Dim OptionGroup As New OptionGroup("OptionGroupDescription = 'Bill'", Con)
@@ -301,7 +301,7 @@ Public Class CalmeNo
 
 
             ErrorCheck = "8"
-            strmulti = New System.Text.StringBuilder
+            strstoredetails = New System.Text.StringBuilder
 
             If StoreDetails.Attributes("StoreBrandName").Value <> "" Then
                 BillReport.lblStoreName.Text = StoreDetails.Attributes("StoreBrandName").Value
@@ -311,54 +311,54 @@ Public Class CalmeNo
 
             ErrorCheck = "8.1"
             If StoreDetails.Attributes("Address1").Value <> "" Then
-                strmulti.Append(StoreDetails.Attributes("Address1").Value & "," & vbCrLf)
+                strstoredetails.Append(StoreDetails.Attributes("Address1").Value & "," & vbCrLf)
             End If
             ErrorCheck = "8.2"
             If StoreDetails.Attributes("Address2").Value <> "" Then
-                strmulti.Append(StoreDetails.Attributes("Address2").Value & "," & vbCrLf)
+                strstoredetails.Append(StoreDetails.Attributes("Address2").Value & "," & vbCrLf)
             End If
             ErrorCheck = "8.3"
             If StoreDetails.Attributes("Address3").Value <> "" Then
-                strmulti.Append(StoreDetails.Attributes("Address3").Value & "," & vbCrLf)
+                strstoredetails.Append(StoreDetails.Attributes("Address3").Value & "," & vbCrLf)
             End If
             ErrorCheck = "8.4"
             ' With both parts present this prints "City - 123456.". With only one, it prints that
             ' part alone, and a pincode alone keeps the trailing dot.
             If StoreDetails.Attributes("CityName").Value <> "" And StoreDetails.Attributes("Pincode").Value <> "" Then
-                strmulti.Append(StoreDetails.Attributes("CityName").Value & " - " & StoreDetails.Attributes("Pincode").Value & "." & vbCrLf)
+                strstoredetails.Append(StoreDetails.Attributes("CityName").Value & " - " & StoreDetails.Attributes("Pincode").Value & "." & vbCrLf)
             ElseIf StoreDetails.Attributes("CityName").Value <> "" Then
-                strmulti.Append(StoreDetails.Attributes("CityName").Value & vbCrLf)
+                strstoredetails.Append(StoreDetails.Attributes("CityName").Value & vbCrLf)
             ElseIf StoreDetails.Attributes("Pincode").Value <> "" Then
-                strmulti.Append(StoreDetails.Attributes("Pincode").Value & "." & vbCrLf)
+                strstoredetails.Append(StoreDetails.Attributes("Pincode").Value & "." & vbCrLf)
             End If
             ErrorCheck = "8.5"
             If StoreDetails.Attributes("Mobile").Value <> "" And StoreDetails.Attributes("LandLine").Value <> "" Then
-                strmulti.Append("PH NO   : " & StoreDetails.Attributes("Mobile").Value & " / " & StoreDetails.Attributes("LandLine").Value & vbCrLf)
+                strstoredetails.Append("PH NO   : " & StoreDetails.Attributes("Mobile").Value & " / " & StoreDetails.Attributes("LandLine").Value & vbCrLf)
             ElseIf StoreDetails.Attributes("Mobile").Value <> "" Then
-                strmulti.Append("PH NO : " & StoreDetails.Attributes("Mobile").Value & vbCrLf)
+                strstoredetails.Append("PH NO : " & StoreDetails.Attributes("Mobile").Value & vbCrLf)
             ElseIf StoreDetails.Attributes("LandLine").Value <> "" Then
-                strmulti.Append("PH NO : " & StoreDetails.Attributes("LandLine").Value & vbCrLf)
+                strstoredetails.Append("PH NO : " & StoreDetails.Attributes("LandLine").Value & vbCrLf)
             End If
             ErrorCheck = "8.6"
             If StoreDetails.Attributes("Email").Value <> "" Then
-                strmulti.Append("Email     : " & StoreDetails.Attributes("Email").Value & vbCrLf)
+                strstoredetails.Append("Email     : " & StoreDetails.Attributes("Email").Value & vbCrLf)
             End If
             ErrorCheck = "8.7"
             ' TINNumber and DLNumber may be absent from the store node, so their existence is
             ' checked first. The other store attributes are read directly and must be present.
             If Not StoreDetails.Attributes("TINNumber") Is Nothing AndAlso Trim(StoreDetails.Attributes("TINNumber").Value) <> "" Then
-                strmulti.Append("TIN NO : " & StoreDetails.Attributes("TINNumber").Value & vbCrLf)
+                strstoredetails.Append("TIN NO : " & StoreDetails.Attributes("TINNumber").Value & vbCrLf)
             End If
             ErrorCheck = "8.7"
             If Not StoreDetails.Attributes("DLNumber") Is Nothing AndAlso Trim(StoreDetails.Attributes("DLNumber").Value) <> "" Then
-                strmulti.Append("LIC NO  : " & StoreDetails.Attributes("DLNumber").Value & vbCrLf)
+                strstoredetails.Append("LIC NO  : " & StoreDetails.Attributes("DLNumber").Value & vbCrLf)
             End If
 
             ErrorCheck = "9"
-            BillReport.lblStoreDetails.Text = strmulti.ToString
+            BillReport.lblStoreDetails.Text = strstoredetails.ToString
 
-            strmulti1 = New System.Text.StringBuilder
-            strmultiattributes = New System.Text.StringBuilder
+            strcustomeraddress = New System.Text.StringBuilder
+            strcustomerattributes = New System.Text.StringBuilder
 
             ' Print Bill Number And Bill Date
             BillReport.lblBillNo.Text = Print_TransactionSeries & Print_TransactionNumber
@@ -369,7 +369,7 @@ Public Class CalmeNo
 
             ' CustomerInfo is only loaded under the matching condition above, so every read of it
             ' has to stay inside this block.
-            If CustomCode <> "" AndAlso CustomCode <> 0 Then
+            If CustomerCode <> "" AndAlso CustomerCode <> 0 Then
 
                 If CustomerInfo.Attributes("CustomerName").Value <> "" Then
                     BillReport.lblCustomerName.Text = CustomerInfo.Attributes("CustomerName").Value
@@ -377,65 +377,65 @@ Public Class CalmeNo
 
                 ErrorCheck = "10.1"
                 If CustomerInfo.Attributes("CAAddress1").Value <> "" Then
-                    strmulti1.Append(CustomerInfo.Attributes("CAAddress1").Value & "," & vbCrLf)
+                    strcustomeraddress.Append(CustomerInfo.Attributes("CAAddress1").Value & "," & vbCrLf)
                 End If
                 ErrorCheck = "10.2"
                 If CustomerInfo.Attributes("CAAddress2").Value <> "" Then
-                    strmulti1.Append(CustomerInfo.Attributes("CAAddress2").Value & "," & vbCrLf)
+                    strcustomeraddress.Append(CustomerInfo.Attributes("CAAddress2").Value & "," & vbCrLf)
                 End If
                 ErrorCheck = "10.3"
                 If CustomerInfo.Attributes("CAAddress3").Value <> "" Then
-                    strmulti1.Append(CustomerInfo.Attributes("CAAddress3").Value & "," & vbCrLf)
+                    strcustomeraddress.Append(CustomerInfo.Attributes("CAAddress3").Value & "," & vbCrLf)
                 End If
                 ErrorCheck = "10.4"
                 If CustomerInfo.Attributes("CACityName").Value <> "" And CustomerInfo.Attributes("CAPinCode").Value <> "" Then
-                    strmulti1.Append(CustomerInfo.Attributes("CACityName").Value & " - " & CustomerInfo.Attributes("CAPinCode").Value & "." & vbCrLf)
+                    strcustomeraddress.Append(CustomerInfo.Attributes("CACityName").Value & " - " & CustomerInfo.Attributes("CAPinCode").Value & "." & vbCrLf)
                 ElseIf CustomerInfo.Attributes("CACityName").Value <> "" Then
-                    strmulti1.Append(CustomerInfo.Attributes("CACityName").Value & vbCrLf)
+                    strcustomeraddress.Append(CustomerInfo.Attributes("CACityName").Value & vbCrLf)
                 ElseIf CustomerInfo.Attributes("CAPinCode").Value <> "" Then
-                    strmulti1.Append(CustomerInfo.Attributes("CAPinCode").Value & "." & vbCrLf)
+                    strcustomeraddress.Append(CustomerInfo.Attributes("CAPinCode").Value & "." & vbCrLf)
                 End If
                 ErrorCheck = "10.5"
                 If CustomerInfo.Attributes("CAMobile").Value <> "" Then
-                    strmultiattributes.Append("Dealer/Farmer Mobile     : " & CustomerInfo.Attributes("CAMobile").Value & vbCrLf)
+                    strcustomerattributes.Append("Dealer/Farmer Mobile     : " & CustomerInfo.Attributes("CAMobile").Value & vbCrLf)
                 End If
                 ErrorCheck = "10.6"
                 ' The salesman comes from the bill header, yet it prints only when the bill has a
                 ' customer.
                 If Not BillHeader.Attributes("SalesmanName") Is Nothing AndAlso Trim(BillHeader.Attributes("SalesmanName").Value) <> "" Then
-                    strmultiattributes.Append("Sales Man                     : " & BillHeader.Attributes("SalesmanName").Value & vbCrLf)
+                    strcustomerattributes.Append("Sales Man                     : " & BillHeader.Attributes("SalesmanName").Value & vbCrLf)
                 End If
                 ErrorCheck = "10.7"
                 If Not CustomerInfo.Attributes("CAEmail") Is Nothing AndAlso Trim(CustomerInfo.Attributes("CAEmail").Value) <> "" Then
-                    strmultiattributes.Append("Dealer/Farmer EMail       : " & CustomerInfo.Attributes("CAEmail").Value & vbCrLf)
+                    strcustomerattributes.Append("Dealer/Farmer EMail       : " & CustomerInfo.Attributes("CAEmail").Value & vbCrLf)
                 End If
                 ErrorCheck = "10.8"
                 If Not CustomerInfo.Attributes("TINNumber") Is Nothing AndAlso Trim(CustomerInfo.Attributes("TINNumber").Value) <> "" Then
-                    strmultiattributes.Append("Dealer/Farmer TINNo     : " & CustomerInfo.Attributes("TINNumber").Value & vbCrLf)
+                    strcustomerattributes.Append("Dealer/Farmer TINNo     : " & CustomerInfo.Attributes("TINNumber").Value & vbCrLf)
                 End If
                 ErrorCheck = "10.81"
                 If Not CustomerInfo.Attributes("DLNumber") Is Nothing AndAlso Trim(CustomerInfo.Attributes("DLNumber").Value) <> "" Then
-                    strmultiattributes.Append("LIC NO                            : " & CustomerInfo.Attributes("DLNumber").Value & vbCrLf)
+                    strcustomerattributes.Append("LIC NO                            : " & CustomerInfo.Attributes("DLNumber").Value & vbCrLf)
                 End If
             End If
 
 
             ErrorCheck = "11"
-            BillReport.lblCustomerDetail1.Text = strmulti1.ToString
-            BillReport.lblCustomerDetail2.Text = strmultiattributes.ToString
+            BillReport.lblCustomerDetail1.Text = strcustomeraddress.ToString
+            BillReport.lblCustomerDetail2.Text = strcustomerattributes.ToString
 
             Precision4Trans = Helper.GetPrecision4Trans()
             Precision4Report = Helper.GetPrecision4Reports()
 
             Dim PrevAmount As Double = 0
 
-            Dset.Tables(0).Columns.Add("PrdLelDict")
+            Dset.Tables(0).Columns.Add("PrdLelDisc")
             Dset.Tables(0).AcceptChanges()
             For i = 0 To Dset.Tables(0).Rows.Count - 1
                 ' CDbl fails on DBNull, so both discount columns must hold numbers on every row.
                 ' Example: 5 and 2.5 give "7.50". The new column holds strings, and its name is
                 ' what cellDisc binds to.
-                Dset.Tables(0).Rows(i)("PrdLelDict") = Format(Val(CDbl(Dset.Tables(0).Rows(i)("ProductLevelDiscount")) + CDbl(Dset.Tables(0).Rows(i)("Discount"))), "0.00")
+                Dset.Tables(0).Rows(i)("PrdLelDisc") = Format(Val(CDbl(Dset.Tables(0).Rows(i)("ProductLevelDiscount")) + CDbl(Dset.Tables(0).Rows(i)("Discount"))), "0.00")
             Next
 
             ' Set Report DataSource, DataMember and DataBindings
@@ -451,7 +451,7 @@ Public Class CalmeNo
             BillReport.cellExp.DataBindings.Add("Text", Dset, "Product.ExpiryDate")
             BillReport.cellQty.DataBindings.Add("Text", Dset, "Product.Quantity")
             BillReport.cellUPrice.DataBindings.Add("Text", Dset, "Product.Price")
-            BillReport.cellDisc.DataBindings.Add("Text", Dset, "Product.PrdLelDict")
+            BillReport.cellDisc.DataBindings.Add("Text", Dset, "Product.PrdLelDisc")
             BillReport.cellValue.DataBindings.Add("Text", Dset, "Product.MRPTotal")
 
             ErrorCheck = "13"
@@ -520,15 +520,15 @@ Public Class CalmeNo
             BillReport.lblAmtWrds.Text = ("Amount In Words : " & Helper.AmountInWords(Val(BillHeader.Attributes("BillAmount").Value)))
 
             ErrorCheck = "17"
-            BillHeaderFooter1 = ""
+            FooterMessage = ""
 
             ' Footer 2 and 3 are joined with no line break between them. Example: "A", "B" and "C"
             ' become "A", a line break, then "BC" and a line break.
-            BillHeaderFooter1 += Helper.GetOptionValue4ParamKey("BillHeaderFooter1", StoreCode, Con, Nothing) & vbCrLf
-            BillHeaderFooter1 += Helper.GetOptionValue4ParamKey("BillHeaderFooter2", StoreCode, Con, Nothing)
-            BillHeaderFooter1 += Helper.GetOptionValue4ParamKey("BillHeaderFooter3", StoreCode, Con, Nothing) & vbCrLf
+            FooterMessage += Helper.GetOptionValue4ParamKey("BillHeaderFooter1", StoreCode, Con, Nothing) & vbCrLf
+            FooterMessage += Helper.GetOptionValue4ParamKey("BillHeaderFooter2", StoreCode, Con, Nothing)
+            FooterMessage += Helper.GetOptionValue4ParamKey("BillHeaderFooter3", StoreCode, Con, Nothing) & vbCrLf
 
-            BillReport.lblFooterMessage.Text = BillHeaderFooter1
+            BillReport.lblFooterMessage.Text = FooterMessage
             TotalAmount = "For "
             ' Unlike the title, there is no fallback to the client name here, so a blank brand
             ' prints only "For ".
