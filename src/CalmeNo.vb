@@ -131,7 +131,6 @@ Public Class CalmeNo
         Dim CustomerInfo As XmlNode
         Dim StoreInfoXML As XmlDocument
         Dim FooterMessage As String
-        Dim TotalAmount As String
         Dim Precision4Trans As String
         Dim Precision4Report As String
         Dim CopyHeader As String
@@ -176,7 +175,6 @@ Public Class CalmeNo
             Dim BillReport As New RWBill4CalmeNo()
             ParamTable = New Hashtable()
 
-            StoreCode = Print_StoreCode   'Get the print store code
             ParamTable.Add("BDate", Print_TransactionDate)
             ParamTable.Add("BSeries", Print_TransactionSeries)
             ParamTable.Add("BNumber", Print_TransactionNumber)
@@ -435,7 +433,7 @@ Public Class CalmeNo
                 ' CDbl fails on DBNull, so both discount columns must hold numbers on every row.
                 ' Example: 5 and 2.5 give "7.50". The new column holds strings, and its name is
                 ' what cellDisc binds to.
-                Dset.Tables(0).Rows(i)("PrdLelDisc") = Format(Val(CDbl(Dset.Tables(0).Rows(i)("ProductLevelDiscount")) + CDbl(Dset.Tables(0).Rows(i)("Discount"))), "0.00")
+                Dset.Tables(0).Rows(i)("PrdLelDisc") = Format(CDbl(Dset.Tables(0).Rows(i)("ProductLevelDiscount")) + CDbl(Dset.Tables(0).Rows(i)("Discount")), "0.00")
             Next
 
             ' Set Report DataSource, DataMember and DataBindings
@@ -476,7 +474,7 @@ Public Class CalmeNo
                     If Not lTaxRow("TaxDescription") Is Nothing AndAlso lTaxRow("TaxDescription").ToString <> "" Then
                         taxlen = lTaxRow("LocalSalesTax").ToString
                         taxdesc = lTaxRow("TaxDescription").ToString
-                        taxamt = (lTaxRow("TaxAmount").ToString)
+                        taxamt = lTaxRow("TaxAmount").ToString
                     Else
                         taxdesc = ""
 
@@ -501,8 +499,7 @@ Public Class CalmeNo
 
             ErrorCheck = "16"
 
-            Dim paystr As String = BillPrintHelper.GetStringFromSP(Con, "SSP_GetPaymentDetail4BillPrint", ParamTable, Nothing)
-            BillReport.lblPaymentDetails.Text = paystr
+            BillReport.lblPaymentDetails.Text = BillPrintHelper.GetStringFromSP(Con, "SSP_GetPaymentDetail4BillPrint", ParamTable, Nothing)
 
             ' F2 pads to two decimals with the current culture's separator. Example: 1234.5 prints
             ' as 1234.50.
@@ -511,13 +508,13 @@ Public Class CalmeNo
 
             ' Both signs are dropped before subtracting. Example: OtherDebit -50 and OtherCredit
             ' 20 print as 30.00.
-            BillReport.cellOtherCharges.Text = String.Format("{0:F2}", (Math.Abs((Val(BillHeader.Attributes("OtherDebit").Value))) - Math.Abs(Val(BillHeader.Attributes("OtherCredit").Value))))
+            BillReport.cellOtherCharges.Text = String.Format("{0:F2}", Math.Abs(Val(BillHeader.Attributes("OtherDebit").Value)) - Math.Abs(Val(BillHeader.Attributes("OtherCredit").Value)))
             BillReport.cellROD.Text = String.Format("{0:F2}", Val(BillHeader.Attributes("ROD").Value))
             ' This replaces the value set from the tax rows above. The printed cell shows the
             ' header GrossAmount.
             BillReport.CellTaxableAmt.Text = String.Format("{0:F2}", Val(BillHeader.Attributes("GrossAmount").Value))
             BillReport.cellTotal.Text = String.Format("{0:F2}", Val(BillHeader.Attributes("BillAmount").Value))
-            BillReport.lblAmtWrds.Text = ("Amount In Words : " & Helper.AmountInWords(Val(BillHeader.Attributes("BillAmount").Value)))
+            BillReport.lblAmtWrds.Text = "Amount In Words : " & Helper.AmountInWords(Val(BillHeader.Attributes("BillAmount").Value))
 
             ErrorCheck = "17"
             FooterMessage = ""
@@ -529,11 +526,9 @@ Public Class CalmeNo
             FooterMessage += Helper.GetOptionValue4ParamKey("BillHeaderFooter3", StoreCode, Con, Nothing) & vbCrLf
 
             BillReport.lblFooterMessage.Text = FooterMessage
-            TotalAmount = "For "
             ' Unlike the title, there is no fallback to the client name here, so a blank brand
             ' prints only "For ".
-            TotalAmount = TotalAmount & (StoreDetails.Attributes("StoreBrandName").Value)
-            BillReport.lblFooter2.Text = TotalAmount
+            BillReport.lblFooter2.Text = "For " & StoreDetails.Attributes("StoreBrandName").Value
             'path for terms and conditions RichTextBox
             ErrorCheck = "18"
             ' A terms file named for the store wins over the shared Terms.rtf. If neither exists,
