@@ -95,10 +95,7 @@ Public Class CalmeNo
     End Property
 
     Private ErrorCheck As String
-    Private PrintResult As String = "1"
     Private Con As System.Data.Common.DbConnection
-    Private Cmd As System.Data.Common.DbCommand
-    Private ParentFolderName As String
     Private ParamTable As Hashtable
     ''' <summary>
     ''' These are instance fields, so values from an earlier call on the same instance stay until a
@@ -106,7 +103,6 @@ Public Class CalmeNo
     ''' </summary>
     Dim taxlen As String = ""
     Dim taxdesc As String = ""
-    Dim testprint As String = ""
     Dim taxamt As Double = 0.0
 
     ''' <summary>
@@ -116,14 +112,11 @@ Public Class CalmeNo
     ''' </summary>
     Public Function CreatePrint() As Object Implements IBillPrint.CreatePrint
         Dim BillHeader As XmlNode    ' Define an "xml Node" to manipulate separate nodes inside nodelist
-        Dim QueryStr As String
         Dim CustomerCode As String
-        Dim BillHeaderResult As String
         Dim BillDetailResult As String
         Dim BillXML As XmlDocument
         Dim BillDetailXML As XmlDocument
         Dim Dset As DataSet
-        Dim LocalSaleTax As String = ""
         Dim ClientName As String = ""
         Dim CustomerInfoResult As String
         Dim StoreInfoResult As String
@@ -143,17 +136,12 @@ Public Class CalmeNo
 
         Dim ProductCount As Double
         Dim ProductNode As Object
-        Dim strmulti2, strbilltitle, strstoredetails, strcustomeraddress, strcustomerattributes As StringBuilder
+        Dim strbilltitle, strstoredetails, strcustomeraddress, strcustomerattributes As StringBuilder
         Dim i As Integer
         Dim sreader As StringReader
-        Dim Lelval As String
         Dim StoreDetails As XmlNode
-        Dim docStore As New XmlDocument
-        Dim CharCode As Integer = 65
         Units = 0 : Value = 0 : Tax = 0 : Total = 0
-        Dim transactiondeb As Double = 0
 
-        strmulti2 = Nothing
         strcustomeraddress = Nothing
         strcustomerattributes = Nothing
         strbilltitle = Nothing
@@ -179,8 +167,6 @@ Public Class CalmeNo
             ParamTable.Add("BSeries", Print_TransactionSeries)
             ParamTable.Add("BNumber", Print_TransactionNumber)
             ParamTable.Add("SCode", StoreCode)
-
-            QueryStr = Print_TransactionSeries & Print_TransactionNumber
 
             '-----bill copy header
 
@@ -424,8 +410,6 @@ Public Class CalmeNo
 
             Precision4Trans = Helper.GetPrecision4Trans()
             Precision4Report = Helper.GetPrecision4Reports()
-
-            Dim PrevAmount As Double = 0
 
             Dset.Tables(0).Columns.Add("PrdLelDisc")
             Dset.Tables(0).AcceptChanges()
